@@ -34,4 +34,28 @@ Partial Public Class iFlash
 
 #End Region
 
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        ListBox2.Items.Clear()
+        ListBox9.Items.Clear()
+        Dim vid As String = UCase(Trim(TextBox1.Text))
+        Dim pid As String = UCase(Trim(TextBox2.Text))
+        For i As Integer = 0 To ListBox4.Items.Count - 1
+            If UCase(Trim(ListBox4.Items(i))) = vid And UCase(Trim(ListBox5.Items(i))) = pid Then
+                ListBox2.Items.Add(ListBox8.Items(i) & ", " & ListBox3.Items(i) & ", " & ListBox6.Items(i))
+                ListBox9.Items.Add(i)
+            End If
+        Next
+        Label8.Visible = ListBox2.Items.Count = 0
+    End Sub
+
+    Private Sub ListBox2_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ListBox2.SelectedIndexChanged
+        If ListBox2.SelectedIndex < 0 Then Exit Sub
+        Dim row As Integer = ListBox9.Items(ListBox2.SelectedIndex)
+        TextBox3.Text = ListBox8.Items(row)
+        TextBox4.Text = ListBox3.Items(row)
+        TextBox5.Text = ListBox6.Items(row)
+        TextBox6.Text = ListBox7.Items(row)
+        TextBox7.Text = ListBox1.Items(row)
+    End Sub
+
 End Class 'iFlash

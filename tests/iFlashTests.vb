@@ -13,4 +13,45 @@ Public Class iFlashTests
         End Using
     End Sub
 
+
+    Private Shared Function Search(ByVal form As iFlash, ByVal vid As String, ByVal pid As String) As System.Windows.Forms.ListBox.ObjectCollection
+        form.TextBox1.Text = vid
+        form.TextBox2.Text = pid
+        form.Button1.PerformClick()
+        Return form.ListBox2.Items
+    End Function
+
+    <Fact>
+    Public Sub SearchIgnoresCaseAndSurroundingSpaces()
+        Using form As New iFlash()
+            form.Show()
+            Assert.Equal(128, Search(form, "058f", "6387").Count)
+            Assert.False(form.Label8.Visible)
+            Assert.Equal(11, Search(form, "0930", "6545").Count)
+            Assert.Equal(11, form.ListBox9.Items.Count)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SelectingAResultShowsItsRow()
+        Using form As New iFlash()
+            form.Show()
+            Assert.Equal({"–, 4 Gb, 82801EB", "–, 8 Gb, PS2232BC-F", "–, 4 Gb, –", "–, 4 Gb, –"}, Search(form, "8086", "24d2").Cast(Of String)())
+            form.ListBox2.SelectedIndex = 1
+            Assert.Equal({"–", "8 Gb", "PS2232BC-F", "2xTH58NVG5D1DTG20", "–"},
+                         {form.TextBox3.Text, form.TextBox4.Text, form.TextBox5.Text, form.TextBox6.Text, form.TextBox7.Text})
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SearchWithoutMatchAfterASelectionListsNothing()
+        Using form As New iFlash()
+            form.Show()
+            Search(form, "8086", "24D2")
+            form.ListBox2.SelectedIndex = 0
+            Assert.Empty(Search(form, "", "24D2"))
+            Assert.True(form.Label8.Visible)
+        End Using
+    End Sub
+
 End Class
