@@ -58,4 +58,18 @@ Partial Public Class iFlash
         TextBox7.Text = ListBox1.Items(row)
     End Sub
 
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+        For Each usb As ManagementObject In New ManagementObjectSearcher("SELECT * FROM Win32_USBHub").Get()
+            Dim id As String = usb("DeviceID")
+            If id.Contains("VID_") And id.Contains("PID_") Then
+                TextBox1.Text = id.Substring(id.IndexOf("VID_") + 4, 4)
+                TextBox2.Text = id.Substring(id.IndexOf("PID_") + 4, 4)
+            End If
+        Next
+    End Sub
+
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Me.Close()
+    End Sub
+
 End Class 'iFlash

@@ -54,4 +54,51 @@ Public Class iFlashTests
         End Using
     End Sub
 
+
+    Private Shared Sub AddDevice(ByVal folder As String, ByVal name As String, ByVal vendor As String, ByVal product As String)
+        IO.Directory.CreateDirectory(IO.Path.Combine(folder, name))
+        IO.File.WriteAllText(IO.Path.Combine(folder, name, "idVendor"), vendor & vbLf)
+        IO.File.WriteAllText(IO.Path.Combine(folder, name, "idProduct"), product & vbLf)
+    End Sub
+
+    Private Shared Function UsbDevicesWithARootHub() As String
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), IO.Path.GetRandomFileName())
+        AddDevice(folder, "usb1", "1d6b", "0002")
+        Environment.SetEnvironmentVariable("IFLASH_USB_DEVICES", folder)
+        Return folder
+    End Function
+
+    <Fact>
+    Public Sub DetectReadsTheDriveBesideTheRootHub()
+        Dim folder As String = UsbDevicesWithARootHub()
+        AddDevice(folder, "1-1", "0951", "1603")
+        Using form As New iFlash()
+            form.Show()
+            form.Button2.PerformClick()
+            Assert.Equal({"0951", "1603"}, {form.TextBox1.Text, form.TextBox2.Text})
+        End Using
+        IO.Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub DetectWithoutADriveLeavesTheBoxes()
+        Dim folder As String = UsbDevicesWithARootHub()
+        Using form As New iFlash()
+            form.Show()
+            form.TextBox1.Text = "058f"
+            form.TextBox2.Text = "6387"
+            form.Button2.PerformClick()
+            Assert.Equal({"058f", "6387"}, {form.TextBox1.Text, form.TextBox2.Text})
+        End Using
+        IO.Directory.Delete(folder, True)
+    End Sub
+
+    <Fact>
+    Public Sub ExitClosesTheWindow()
+        Dim form As New iFlash()
+        form.Show()
+        form.Button3.PerformClick()
+        Assert.True(form.IsDisposed)
+    End Sub
+
 End Class
