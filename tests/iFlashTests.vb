@@ -13,7 +13,6 @@ Public Class iFlashTests
         End Using
     End Sub
 
-
     Private Shared Function Search(ByVal form As iFlash, ByVal vid As String, ByVal pid As String) As System.Windows.Forms.ListBox.ObjectCollection
         form.TextBox1.Text = vid
         form.TextBox2.Text = pid
@@ -53,7 +52,6 @@ Public Class iFlashTests
             Assert.True(form.Label8.Visible)
         End Using
     End Sub
-
 
     Private Shared Sub AddDevice(ByVal folder As String, ByVal name As String, ByVal vendor As String, ByVal product As String)
         IO.Directory.CreateDirectory(IO.Path.Combine(folder, name))
