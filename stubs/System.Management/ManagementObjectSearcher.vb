@@ -15,11 +15,13 @@ Namespace System.Management
             Dim devices As New List(Of ManagementObject)
             For Each device As String In Directory.GetDirectories(folder).OrderBy(Function(d) d, StringComparer.Ordinal)
                 Dim name As String = Path.GetFileName(device)
+                Dim vendor As String = Path.Combine(device, "idVendor")
+                Dim product As String = Path.Combine(device, "idProduct")
                 If name.StartsWith("usb") Then
                     devices.Add(New ManagementObject("USB\ROOT_HUB\" & name))
-                ElseIf File.Exists(Path.Combine(device, "idVendor")) And File.Exists(Path.Combine(device, "idProduct")) Then
-                    devices.Add(New ManagementObject("USB\VID_" & File.ReadAllText(Path.Combine(device, "idVendor")).Trim().ToUpperInvariant() &
-                                                     "&PID_" & File.ReadAllText(Path.Combine(device, "idProduct")).Trim().ToUpperInvariant() & "\" & name))
+                ElseIf File.Exists(vendor) And File.Exists(product) Then
+                    devices.Add(New ManagementObject("USB\VID_" & File.ReadAllText(vendor).Trim().ToUpperInvariant() &
+                                                     "&PID_" & File.ReadAllText(product).Trim().ToUpperInvariant() & "\" & name))
                 End If
             Next
             Return New ManagementObjectCollection(devices)
