@@ -13,6 +13,7 @@ Namespace System.Management
             Dim folder As String = Environment.GetEnvironmentVariable("IFLASH_USB_DEVICES")
             If String.IsNullOrEmpty(folder) Then folder = "/sys/bus/usb/devices"
             Dim devices As New List(Of ManagementObject)
+            If Not Directory.Exists(folder) Then Return New ManagementObjectCollection(devices)
             For Each device As String In Directory.GetDirectories(folder).OrderBy(Function(d) d, StringComparer.Ordinal)
                 Dim name As String = Path.GetFileName(device)
                 Dim vendor As String = Path.Combine(device, "idVendor")
