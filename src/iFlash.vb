@@ -37,6 +37,9 @@ Partial Public Class iFlash
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ListBox2.Items.Clear()
         ListBox9.Items.Clear()
+        For Each box As System.Windows.Forms.TextBox In {TextBox3, TextBox4, TextBox5, TextBox6, TextBox7}
+            box.Clear()
+        Next
         Dim vid As String = UCase(Trim(TextBox1.Text))
         Dim pid As String = UCase(Trim(TextBox2.Text))
         For i As Integer = 0 To ListBox4.Items.Count - 1

@@ -50,6 +50,7 @@ Public Class iFlashTests
             form.ListBox2.SelectedIndex = 0
             Assert.Empty(Search(form, "", "24D2"))
             Assert.True(form.Label8.Visible)
+            Assert.Equal({"", "", "", "", ""}, {form.TextBox3.Text, form.TextBox4.Text, form.TextBox5.Text, form.TextBox6.Text, form.TextBox7.Text})
         End Using
     End Sub
 
